@@ -1,0 +1,54 @@
+' The About dialog's jobs, through the form as the program opens it (run under Xvfb).
+Public Class AboutFormTests
+    ' Spelled as About_Form spells it: under Mono a key opened under another spelling is another
+    ' handle, and the dialog's own, which it leaves open, would keep showing the values it first read.
+    Private Const GeneralKeyPath As String = "SOFTWARE\\Talleto\\YDDOM\\2.0\\General"
+
+    Private Shared Function ShownLabel(ByVal about As About_Form, ByVal name As String) As String
+        Return about.Controls(name).Text
+    End Function
+
+    <Fact>
+    Public Sub ShowsTheCopyrightOfTheVersionInfo()
+        Registry.CurrentUser.CreateSubKey(GeneralKeyPath).Close()
+        Using about As New About_Form()
+            about.Show()
+            Dim copyright As String = FileVersionInfo.GetVersionInfo(GetType(About_Form).Assembly.Location).LegalCopyright
+            Assert.False(String.IsNullOrWhiteSpace(copyright))
+            Assert.Equal(copyright, ShownLabel(about, "Copyright_Label"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShowsTheLicenseeAndBlanksWhenTheValuesAreGone()
+        Using generalKey As RegistryKey = Registry.CurrentUser.CreateSubKey(GeneralKeyPath)
+            generalKey.SetValue("UserName", "山田 太郎")
+            generalKey.SetValue("Organization", "大阪高速鉄道")
+        End Using
+        Using about As New About_Form()
+            about.Show()
+            Assert.Equal("山田 太郎", ShownLabel(about, "UserName_Label"))
+            Assert.Equal("大阪高速鉄道", ShownLabel(about, "Organization_Label"))
+        End Using
+
+        Using generalKey As RegistryKey = Registry.CurrentUser.CreateSubKey(GeneralKeyPath)
+            generalKey.DeleteValue("UserName")
+            generalKey.DeleteValue("Organization")
+        End Using
+        Using about As New About_Form()
+            about.Show()
+            Assert.Equal("", ShownLabel(about, "UserName_Label"))
+            Assert.Equal("", ShownLabel(about, "Organization_Label"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OkClosesTheDialog()
+        Registry.CurrentUser.CreateSubKey(GeneralKeyPath).Close()
+        Using about As New About_Form()
+            AddHandler about.Shown, Sub() CType(about.Controls("OK_Button"), Button).PerformClick()
+            Assert.Equal(DialogResult.OK, about.ShowDialog())
+            Assert.False(about.Visible)
+        End Using
+    End Sub
+End Class
