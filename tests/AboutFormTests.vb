@@ -1,8 +1,6 @@
 ' The About dialog's jobs, through the form as the program opens it (run under Xvfb).
 Public Class AboutFormTests
-    ' Spelled as About_Form spells it: under Mono a key opened under another spelling is another
-    ' handle, and the dialog's own, which it leaves open, would keep showing the values it first read.
-    Private Const GeneralKeyPath As String = "SOFTWARE\\Talleto\\YDDOM\\2.0\\General"
+    Private Const GeneralKeyPath As String = "SOFTWARE\Talleto\YDDOM\2.0\General"
 
     Private Shared Function ShownLabel(ByVal about As About_Form, ByVal name As String) As String
         Return about.Controls(name).Text
@@ -35,6 +33,13 @@ Public Class AboutFormTests
             generalKey.DeleteValue("UserName")
             generalKey.DeleteValue("Organization")
         End Using
+        Using about As New About_Form()
+            about.Show()
+            Assert.Equal("", ShownLabel(about, "UserName_Label"))
+            Assert.Equal("", ShownLabel(about, "Organization_Label"))
+        End Using
+
+        Registry.CurrentUser.DeleteSubKeyTree(GeneralKeyPath)
         Using about As New About_Form()
             about.Show()
             Assert.Equal("", ShownLabel(about, "UserName_Label"))
