@@ -6,6 +6,14 @@ Public Class AboutFormTests
         Return about.Controls(name).Text
     End Function
 
+    Private Shared Sub AssertShownLicensee(ByVal userName As String, ByVal organization As String)
+        Using about As New About_Form()
+            about.Show()
+            Assert.Equal(userName, ShownLabel(about, "UserName_Label"))
+            Assert.Equal(organization, ShownLabel(about, "Organization_Label"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ShowsTheCopyrightOfTheVersionInfo()
         Registry.CurrentUser.CreateSubKey(GeneralKeyPath).Close()
@@ -23,28 +31,16 @@ Public Class AboutFormTests
             generalKey.SetValue("UserName", "山田 太郎")
             generalKey.SetValue("Organization", "大阪高速鉄道")
         End Using
-        Using about As New About_Form()
-            about.Show()
-            Assert.Equal("山田 太郎", ShownLabel(about, "UserName_Label"))
-            Assert.Equal("大阪高速鉄道", ShownLabel(about, "Organization_Label"))
-        End Using
+        AssertShownLicensee("山田 太郎", "大阪高速鉄道")
 
         Using generalKey As RegistryKey = Registry.CurrentUser.CreateSubKey(GeneralKeyPath)
             generalKey.DeleteValue("UserName")
             generalKey.DeleteValue("Organization")
         End Using
-        Using about As New About_Form()
-            about.Show()
-            Assert.Equal("", ShownLabel(about, "UserName_Label"))
-            Assert.Equal("", ShownLabel(about, "Organization_Label"))
-        End Using
+        AssertShownLicensee("", "")
 
         Registry.CurrentUser.DeleteSubKeyTree(GeneralKeyPath)
-        Using about As New About_Form()
-            about.Show()
-            Assert.Equal("", ShownLabel(about, "UserName_Label"))
-            Assert.Equal("", ShownLabel(about, "Organization_Label"))
-        End Using
+        AssertShownLicensee("", "")
     End Sub
 
     <Fact>
