@@ -26,15 +26,15 @@ Partial Public Class About_Form
         Me.Copyright_Label.Text = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly().Location).LegalCopyright
 
         '서명 정보
-        Dim sdkRegKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Talleto\\YDDOM\\2.0\\General", True)
+        Dim generalKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Talleto\\YDDOM\\2.0\\General", True)
         Dim UserName, Organization As String
-        UserName = CStr(sdkRegKey?.GetValue("UserName"))
+        UserName = CStr(generalKey?.GetValue("UserName"))
         ' CStr gives Nothing when the value is absent, and VB's = Nothing also matches an empty
         ' string, so either case ends up as a blank label.
         If (UserName = Nothing) Then UserName = ""
-        Organization = CStr(sdkRegKey?.GetValue("Organization"))
+        Organization = CStr(generalKey?.GetValue("Organization"))
         If (Organization = Nothing) Then Organization = ""
-        sdkRegKey?.Close()
+        generalKey?.Close()
         Me.UserName_Label.Text = UserName
         Me.Organization_Label.Text = Organization
 
