@@ -26,7 +26,7 @@ Partial Public Class About_Form
         Me.Copyright_Label.Text = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly().Location).LegalCopyright
 
         '서명 정보
-        Dim generalKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\\Talleto\\YDDOM\\2.0\\General", True)
+        Dim generalKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Talleto\YDDOM\2.0\General", True)
         Dim UserName, Organization As String
         UserName = CStr(generalKey?.GetValue("UserName"))
         ' CStr gives Nothing when the value is absent, and VB's = Nothing also matches an empty
