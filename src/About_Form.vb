@@ -25,7 +25,7 @@ Partial Public Class About_Form
         'The copyright information is stored on version info.
         Me.Copyright_Label.Text = System.Diagnostics.FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly().Location).LegalCopyright
 
-        '서명 정보
+        'The licensee is stored in the registry.
         Dim generalKey As RegistryKey = Registry.CurrentUser.OpenSubKey("SOFTWARE\Talleto\YDDOM\2.0\General", True)
         Dim UserName, Organization As String
         UserName = CStr(generalKey?.GetValue("UserName"))
