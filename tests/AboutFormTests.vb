@@ -16,7 +16,6 @@ Public Class AboutFormTests
 
     <Fact>
     Public Sub ShowsTheCopyrightOfTheVersionInfo()
-        Registry.CurrentUser.CreateSubKey(GeneralKeyPath).Close()
         Using about As New About_Form()
             about.Show()
             Dim copyright As String = FileVersionInfo.GetVersionInfo(GetType(About_Form).Assembly.Location).LegalCopyright
@@ -45,7 +44,6 @@ Public Class AboutFormTests
 
     <Fact>
     Public Sub OkClosesTheDialog()
-        Registry.CurrentUser.CreateSubKey(GeneralKeyPath).Close()
         Using about As New About_Form()
             AddHandler about.Shown, Sub() CType(about.Controls("OK_Button"), Button).PerformClick()
             Assert.Equal(DialogResult.OK, about.ShowDialog())
